@@ -1,0 +1,2 @@
+Public Class DCHeaderOtherInfo
+End Class
