@@ -603,10 +603,10 @@ Public Class AlvaVex
             ' A store-specific terms file such as Terms\12.rtf for store 12 takes priority
             ' over the shared Terms.rtf. If neither exists, the terms label is left as
             ' designed. The folder name is the setup information with spaces removed.
-            If System.IO.File.Exists(HttpContext.Current.Request.MapPath("\shopaid\ispages\bills\" + oSetup.Information.Replace(" ", "") + "\Terms\" + Print_StoreCode.ToString + ".rtf")) Then
-                oA4Huid4eci.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("\shopaid\ispages\bills\" + oSetup.Information.Replace(" ", "") + "\Terms\" + Print_StoreCode.ToString + ".rtf"))
-            ElseIf System.IO.File.Exists(HttpContext.Current.Request.MapPath("\shopaid\ispages\bills\" + oSetup.Information.Replace(" ", "") + "\Terms\Terms.rtf")) Then
-                oA4Huid4eci.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("\shopaid\ispages\bills\" + oSetup.Information.Replace(" ", "") + "\Terms\Terms.rtf"))
+            If System.IO.File.Exists(HttpContext.Current.Request.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/" + Print_StoreCode.ToString + ".rtf")) Then
+                oA4Huid4eci.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/" + Print_StoreCode.ToString + ".rtf"))
+            ElseIf System.IO.File.Exists(HttpContext.Current.Request.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/Terms.rtf")) Then
+                oA4Huid4eci.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/Terms.rtf"))
             End If
 
             ErrorCheck = "75"
