@@ -124,10 +124,10 @@ Namespace DevExpress.XtraReports.UI
             SerializableRtfString = IO.File.ReadAllText(Path)
         End Sub
 
-        ' The RTF with its paragraph marks as line breaks and its other control words and braces left out.
+        ' The RTF with its paragraph marks as line breaks, and its other control words (with the
+        ' space or line break that ends them), braces and source line breaks left out.
         Friend Overrides Function ExportText() As String
-            Dim Plain As String = Regex.Replace(SerializableRtfString, "\\par\b ?", vbNewLine)
-            Return Regex.Replace(Plain, "\\[a-z]+-?\d* ?|[{}]", "").Trim()
+            Return Regex.Replace(SerializableRtfString, "\\([a-z]+)-?\d*(?: |\r?\n)?|\r?\n|[{}]", Function(m) If(m.Groups(1).Value = "par", vbNewLine, "")).Trim()
         End Function
     End Class
 
