@@ -4,15 +4,9 @@ Imports Fennoren.Web.Help
 Public Class AlvaVexTests
     Implements IClassFixture(Of BillDatabase)
 
-    Private Shared ReadOnly Host As PrintHost = PrintHost.Create(Path.Combine(Path.GetTempPath(), "alvavex-test-site"))
-
-    Private Shared Function Print(ByVal StoreCode As Integer, ByVal Number As Integer) As String
-        Return Host.Print(StoreCode, BillDatabase.BillDate, "IS", Number)
-    End Function
-
     <Fact>
     Public Sub PrintsTheSendingStoreHeader()
-        Dim Text As String = Print(11, 45)
+        Dim Text As String = TestSite.Print(11, 45)
         Assert.StartsWith("North Star Jewels" & vbNewLine & "/shopaid/logo/NorthStar/billlogo.jpg" & vbNewLine &
                           "12 Main St, Block B" & vbNewLine & "Chennai - 600040" & vbNewLine & "Phone : 044-2626  Fax : 044-2627" & vbNewLine & vbNewLine &
                           "TIN No    : | 33AAA | TAX INVOICE | Bill No    : | IS45" & vbNewLine &
@@ -23,12 +17,12 @@ Public Class AlvaVexTests
     <Fact>
     Public Sub PrintsTheReceivingStore()
         Assert.Contains("To" & vbNewLine & "Town Hall Branch" & vbNewLine & vbNewLine & "5 Hall Rd" & vbNewLine & "Near Park" & vbNewLine & "Madurai - 625001" & vbNewLine &
-                        "Contact No   :" & vbNewLine & "98400 12345" & vbNewLine & "TIN No     :" & vbNewLine & "33BBB" & vbNewLine & vbNewLine & "CST No    :" & vbNewLine & "CST-12" & vbNewLine, Print(11, 45))
+                        "Contact No   :" & vbNewLine & "98400 12345" & vbNewLine & "TIN No     :" & vbNewLine & "33BBB" & vbNewLine & vbNewLine & "CST No    :" & vbNewLine & "CST-12" & vbNewLine, TestSite.Print(11, 45))
     End Sub
 
     <Fact>
     Public Sub PrintsTheStoreNameWithoutBrandAndNoReceivingStoreForCustomerCodeZero()
-        Dim Text As String = Print(12, 46)
+        Dim Text As String = TestSite.Print(12, 46)
         Assert.StartsWith("Town Hall Branch" & vbNewLine, Text)
         Assert.Contains("| For Town Hall Branch", Text)
         Assert.Contains("To" & vbNewLine & "Contact No   :" & vbNewLine & "TIN No     :" & vbNewLine & "CST No    :" & vbNewLine, Text)
@@ -39,7 +33,7 @@ Public Class AlvaVexTests
         Assert.Contains("1 | Gold Ring | 4.5 | 2 | 150.50 | 301 | 5.00 | 15.05 | 316.05" & vbNewLine &
                         "2 | Necklace Set | 10 | 1 | 800.00 | 800 | 5.00 | 40.00 | 840.00" & vbNewLine &
                         "2.1 | Chain | 8 | 1 | 500.00 | 500 | 5.00 | 25.00 | 525.00" & vbNewLine &
-                        "2.2 | Pendant | 2 | 1 | 300.00 | 300 | 5.00 | 15.00 | 315.00" & vbNewLine, Print(11, 45))
+                        "2.2 | Pendant | 2 | 1 | 300.00 | 300 | 5.00 | 15.00 | 315.00" & vbNewLine, TestSite.Print(11, 45))
     End Sub
 
     <Fact>
@@ -47,7 +41,19 @@ Public Class AlvaVexTests
         Assert.Contains(" | 5.00 |  | 1901.00 |  | 95.05 | 1996.05" & vbNewLine & "Round Off" & vbNewLine & "0.25" & vbNewLine &
                         "Total | 5.00 | 1901.00 |  | 95.05 | 1234.5" & vbNewLine &
                         "Amount(In Words) | Rupees One Thousand Two Hundred Thirty Four and Fifty Paise Only" & vbNewLine &
-                        "Remarks | Urgent transfer" & vbNewLine, Print(11, 45))
+                        "Remarks | Urgent transfer" & vbNewLine, TestSite.Print(11, 45))
+    End Sub
+
+    <Fact>
+    Public Sub PrintsTheStoresOwnTermsOverTheSharedOnesAndTheDesignedTermsWithoutEither()
+        Dim Terms As String = Path.Combine(TestSite.Folder, "shopaid", "ispages", "bills", "TelvaLio", "Terms")
+        Directory.CreateDirectory(Terms)
+        File.WriteAllText(Path.Combine(Terms, "11.rtf"), "{\rtf1\ansi Terms of store 11\par}")
+        File.WriteAllText(Path.Combine(Terms, "Terms.rtf"), "{\rtf1\ansi Shared terms\par}")
+        Assert.EndsWith("Company Seal With Signature" & vbNewLine & "Terms of store 11" & vbNewLine, TestSite.Print(11, 45))
+        Assert.EndsWith("Company Seal With Signature" & vbNewLine & "Shared terms" & vbNewLine, TestSite.Print(12, 46))
+        Directory.Delete(Terms, True)
+        Assert.EndsWith("Company Seal With Signature" & vbNewLine & "Goods once transferred are accounted to the receiving store." & vbNewLine, TestSite.Print(12, 46))
     End Sub
 
     <Fact>

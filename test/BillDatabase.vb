@@ -10,9 +10,10 @@ Public Class BillDatabase
     Public Shared ReadOnly BillDate As New Date(2026, 3, 5)
 
     Public Sub New()
-        For Each Table As String In {"BillDetail", "BillHeader", "Store", "Setup"}
-            Exec("DELETE FROM " & Table)
+        For Each Table As String In {"BillDetail", "BillHeader", "Store"}
+            Exec("DELETE FROM " & Table & " WHERE StoreCode IN (@p0, @p1)", 11, 12)
         Next
+        Exec("DELETE FROM Setup WHERE SetupID = @p0", 1)
         Exec("INSERT INTO Setup (SetupID, ClientName, Information) VALUES (@p0, @p1, @p2)", 1, "North Star", "Telva Lio")
         Exec("INSERT INTO Store (StoreCode, StoreName, StoreBrandName, Address1, Address2, Address3, CityName, Pincode, LandLine, Fax, Mobile, TINNumber, CSTNumber, Precision) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13)",
              11, "Anna Nagar Stores", "North Star Jewels", "12 Main St", "Block B", "", "Chennai", "600040", "044-2626", "044-2627", "", "33AAA", "CST-11", 2)
