@@ -15,10 +15,11 @@ Public Class BillDatabase
         Next
         Exec("DELETE FROM Setup WHERE SetupID = @p0", 1)
         Exec("INSERT INTO Setup (SetupID, ClientName, Information) VALUES (@p0, @p1, @p2)", 1, "North Star", "Telva Lio")
-        Exec("INSERT INTO Store (StoreCode, StoreName, StoreBrandName, Address1, Address2, Address3, CityName, Pincode, LandLine, Fax, Mobile, TINNumber, CSTNumber, Precision) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13)",
-             11, "Anna Nagar Stores", "North Star Jewels", "12 Main St", "Block B", "", "Chennai", "600040", "044-2626", "044-2627", "", "33AAA", "CST-11", 2)
-        Exec("INSERT INTO Store (StoreCode, StoreName, StoreBrandName, Address1, Address2, Address3, CityName, Pincode, LandLine, Fax, Mobile, TINNumber, CSTNumber, Precision) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13)",
-             12, "Town Hall Branch", "", "5 Hall Rd", "", "Near Park", "Madurai", "625001", "", "", "98400 12345", "33BBB", "CST-12", 3)
+        For Each Store As Object() In {
+                New Object() {11, "Anna Nagar Stores", "North Star Jewels", "12 Main St", "Block B", "", "Chennai", "600040", "044-2626", "044-2627", "", "33AAA", "CST-11", 2},
+                New Object() {12, "Town Hall Branch", "", "5 Hall Rd", "", "Near Park", "Madurai", "625001", "", "", "98400 12345", "33BBB", "CST-12", 3}}
+            Exec("INSERT INTO Store (StoreCode, StoreName, StoreBrandName, Address1, Address2, Address3, CityName, Pincode, LandLine, Fax, Mobile, TINNumber, CSTNumber, Precision) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13)", Store)
+        Next
         Exec("INSERT INTO BillHeader (StoreCode, BillDate, BillSeries, BillNumber, CustomerCode, BillAmount, OrderReference, AdditionalInformation, ROD) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)",
              11, BillDate, "IS", 45, 12, 1234.5D, "PO12;05/03", "Urgent transfer", 0.25D)
         Exec("INSERT INTO BillHeader (StoreCode, BillDate, BillSeries, BillNumber, CustomerCode, BillAmount) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",

@@ -2,7 +2,7 @@ Imports Fennoren.InternalSales.Transaction.Example
 
 ''' <summary>
 ''' Prints the bills of BillDatabase through the example's BillRequest, over a site folder with
-''' the test's config as Web.config and the test's assemblies in bin.
+''' the test's config (the example's Web.config) and the test's assemblies in bin.
 ''' </summary>
 Public Class TestSite
 
