@@ -29,7 +29,7 @@ Namespace DevExpress.XtraReports.UI
         Implements ISupportInitialize
 
         Public Property Name As String
-        Public Overridable Property Text As String = ""
+        Public Property Text As String = ""
         Public Property Font As Font
         Public Property Borders As BorderSide
         Public Property Location As Point
