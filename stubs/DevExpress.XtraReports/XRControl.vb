@@ -14,14 +14,13 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRBinding
         Public PropertyName, DataMember, FormatString As String
-        Public DataSource As Object
     End Class
 
     Public Class XRBindingCollection
         Inherits List(Of XRBinding)
 
         Public Overloads Sub Add(ByVal PropertyName As String, ByVal DataSource As Object, ByVal DataMember As String, Optional ByVal FormatString As String = "")
-            Add(New XRBinding With {.PropertyName = PropertyName, .DataSource = DataSource, .DataMember = DataMember, .FormatString = FormatString})
+            Add(New XRBinding With {.PropertyName = PropertyName, .DataMember = DataMember, .FormatString = FormatString})
         End Sub
     End Class
 
