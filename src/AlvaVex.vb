@@ -223,17 +223,15 @@ Public Class AlvaVex
 
             Dim XmlDoc4StoreDet As Xml.XmlDocument
 
-            ' Store details are requested only for a nonzero store code.
-            If StoreCode <> 0 Then
-                Dim XmlDoc4StoreDetails As String = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
+            ' Store details are requested for every store code, zero included, since the
+            ' sending store's header below reads them.
+            Dim XmlDoc4StoreDetails As String = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
 
-                If XmlDoc4StoreDetails.Contains("<StoreDetails>") = True Then
-                    XmlDoc4StoreDet = New Xml.XmlDocument
-                    XmlDoc4StoreDet.LoadXml(XmlDoc4StoreDetails)
-                Else
-                    Throw New ApplicationException(XmlDoc4StoreDetails & " - ssp_GetStoreDetails4PrintOut")
-                End If
-
+            If XmlDoc4StoreDetails.Contains("<StoreDetails>") = True Then
+                XmlDoc4StoreDet = New Xml.XmlDocument
+                XmlDoc4StoreDet.LoadXml(XmlDoc4StoreDetails)
+            Else
+                Throw New ApplicationException(XmlDoc4StoreDetails & " - ssp_GetStoreDetails4PrintOut")
             End If
 
             ErrorCheck = "12"
