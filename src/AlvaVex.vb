@@ -317,9 +317,9 @@ Public Class AlvaVex
 
             If nodeHeader.Attributes("BillAmount") Is Nothing OrElse Trim(nodeHeader.Attributes("BillAmount").Value) = "" Then
             Else
-                ' The attribute value is text, so it prints exactly as stored. The F2 pattern
-                ' only formats numbers.
-                oA4Huid4eci.cellGtotal1.Text = String.Format("{0:F2}", nodeHeader.Attributes("BillAmount").Value)
+                ' The attribute value is text, which the F2 pattern leaves as it is, so Val
+                ' reads it as a number first.
+                oA4Huid4eci.cellGtotal1.Text = String.Format("{0:F2}", Val(nodeHeader.Attributes("BillAmount").Value))
             End If
             ErrorCheck = "17"
             oA4Huid4eci.CellAmtWords.Text = Helper.AmountInWords(oA4Huid4eci.cellGtotal1.Text)

@@ -39,7 +39,7 @@ Public Class AlvaVexTests
     <Fact>
     Public Sub PrintsTheTotals()
         Assert.Contains(" | 5.00 |  | 1901.00 |  | 95.05 | 1996.05" & vbNewLine & "Round Off" & vbNewLine & "0.25" & vbNewLine &
-                        "Total | 5.00 | 1901.00 |  | 95.05 | 1234.5" & vbNewLine &
+                        "Total | 5.00 | 1901.00 |  | 95.05 | 1234.50" & vbNewLine &
                         "Amount(In Words) | Rupees One Thousand Two Hundred Thirty Four and Fifty Paise Only" & vbNewLine &
                         "Remarks | Urgent transfer" & vbNewLine, TestSite.Print(11, 45))
     End Sub
