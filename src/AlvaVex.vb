@@ -165,7 +165,7 @@ Public Class AlvaVex
                 Con.Open()
                 ErrorCheck = "2"
             End If
-            Dim oA4Huid4eci As New TelvaLio4IS
+            Dim oReport As New TelvaLio4IS
 
             ErrorCheck = "3"
             ParamTable = New Hashtable
@@ -190,7 +190,7 @@ Public Class AlvaVex
 
             ' Spaces are removed from the client name to form the folder, so "North Star"
             ' looks for /shopaid/logo/NorthStar/billlogo.jpg.
-            oA4Huid4eci.logoTelvaLio.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Con).Replace(" ", "") & "/billlogo.jpg"
+            oReport.logoTelvaLio.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Con).Replace(" ", "") & "/billlogo.jpg"
 
             Dim XmlDoc4PTQty As String = BillPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, 2)
             Dim PTQtyDoc As Xml.XmlDocument
@@ -304,25 +304,25 @@ Public Class AlvaVex
             Next
             ErrorCheck = "16"
 
-            oA4Huid4eci.cellGtax.Text = String.Format("{0:F2}", ItemTax)
-            oA4Huid4eci.cellGtotal.Text = String.Format("{0:F2}", ISAmt)
-            oA4Huid4eci.cellGtax1.Text = String.Format("{0:F2}", ItemTax)
+            oReport.cellGtax.Text = String.Format("{0:F2}", ItemTax)
+            oReport.cellGtotal.Text = String.Format("{0:F2}", ISAmt)
+            oReport.cellGtax1.Text = String.Format("{0:F2}", ItemTax)
 
-            oA4Huid4eci.cellTotalUAmt.Text = String.Format("{0:F2}", SIGpriceTEMP)
-            oA4Huid4eci.cellTotalUAmt1.Text = String.Format("{0:F2}", SIGpriceTEMP)
+            oReport.cellTotalUAmt.Text = String.Format("{0:F2}", SIGpriceTEMP)
+            oReport.cellTotalUAmt1.Text = String.Format("{0:F2}", SIGpriceTEMP)
 
 
-            oA4Huid4eci.CellGqty.Text = String.Format("{0:F2}", ItemQuantity)
-            oA4Huid4eci.CellGqty1.Text = String.Format("{0:F2}", ItemQuantity)
+            oReport.CellGqty.Text = String.Format("{0:F2}", ItemQuantity)
+            oReport.CellGqty1.Text = String.Format("{0:F2}", ItemQuantity)
 
             If nodeHeader.Attributes("BillAmount") Is Nothing OrElse Trim(nodeHeader.Attributes("BillAmount").Value) = "" Then
             Else
                 ' The attribute value is text, which the F2 pattern leaves as it is, so Val
                 ' reads it as a number first.
-                oA4Huid4eci.cellGtotal1.Text = String.Format("{0:F2}", Val(nodeHeader.Attributes("BillAmount").Value))
+                oReport.cellGtotal1.Text = String.Format("{0:F2}", Val(nodeHeader.Attributes("BillAmount").Value))
             End If
             ErrorCheck = "17"
-            oA4Huid4eci.CellAmtWords.Text = Helper.AmountInWords(oA4Huid4eci.cellGtotal1.Text)
+            oReport.CellAmtWords.Text = Helper.AmountInWords(oReport.cellGtotal1.Text)
 
             Dim ogroup4Print As New OptionGroup("OptionGroupDescription = 'Bill'", Con)
 
@@ -342,13 +342,13 @@ Public Class AlvaVex
             ' falls back to StoreName, which must then exist.
             If nodestorePTQty.Attributes("StoreBrandName") Is Nothing OrElse Trim(nodestorePTQty.Attributes("StoreBrandName").Value) = "" Then
             Else
-                oA4Huid4eci.lblStoreBrandName.Text = nodestorePTQty.Attributes("StoreBrandName").Value
-                oA4Huid4eci.CellStorenameEnd.Text = "For " + nodestorePTQty.Attributes("StoreBrandName").Value
+                oReport.lblStoreBrandName.Text = nodestorePTQty.Attributes("StoreBrandName").Value
+                oReport.CellStorenameEnd.Text = "For " + nodestorePTQty.Attributes("StoreBrandName").Value
             End If
 
             If nodestorePTQty.Attributes("StoreBrandName") Is Nothing OrElse Trim(nodestorePTQty.Attributes("StoreBrandName").Value) = "" Then
-                oA4Huid4eci.lblStoreBrandName.Text = nodestorePTQty.Attributes("StoreName").Value
-                oA4Huid4eci.CellStorenameEnd.Text = "For " + nodestorePTQty.Attributes("StoreName").Value
+                oReport.lblStoreBrandName.Text = nodestorePTQty.Attributes("StoreName").Value
+                oReport.CellStorenameEnd.Text = "For " + nodestorePTQty.Attributes("StoreName").Value
 
             Else
 
@@ -364,42 +364,42 @@ Public Class AlvaVex
             ' a new line, then "Town - 600001" and a new line.
             If nodestorePTQty.Attributes("Address1") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Address1").Value) = "" Then
             Else
-                oA4Huid4eci.lblStoreAddress.Text += nodestorePTQty.Attributes("Address1").Value + ", "
+                oReport.lblStoreAddress.Text += nodestorePTQty.Attributes("Address1").Value + ", "
             End If
 
             ErrorCheck = "23"
 
             If nodestorePTQty.Attributes("Address2") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Address2").Value) = "" Then
             Else
-                oA4Huid4eci.lblStoreAddress.Text += nodestorePTQty.Attributes("Address2").Value + vbNewLine
+                oReport.lblStoreAddress.Text += nodestorePTQty.Attributes("Address2").Value + vbNewLine
             End If
 
             ErrorCheck = "24"
 
             If nodestorePTQty.Attributes("Address3") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Address3").Value) = "" Then
             Else
-                oA4Huid4eci.lblStoreAddress.Text += nodestorePTQty.Attributes("Address3").Value + ", "
+                oReport.lblStoreAddress.Text += nodestorePTQty.Attributes("Address3").Value + ", "
             End If
 
             ErrorCheck = "25"
 
             If nodestorePTQty.Attributes("CityName") Is Nothing OrElse Trim(nodestorePTQty.Attributes("CityName").Value) = "" Then
             Else
-                oA4Huid4eci.lblStoreAddress.Text += nodestorePTQty.Attributes("CityName").Value
+                oReport.lblStoreAddress.Text += nodestorePTQty.Attributes("CityName").Value
             End If
 
             ErrorCheck = "26"
 
             If nodestorePTQty.Attributes("Pincode") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Pincode").Value) = "" Then
             Else
-                oA4Huid4eci.lblStoreAddress.Text += " - " + nodestorePTQty.Attributes("Pincode").Value + vbNewLine
+                oReport.lblStoreAddress.Text += " - " + nodestorePTQty.Attributes("Pincode").Value + vbNewLine
             End If
 
             ErrorCheck = "27"
 
             If nodestorePTQty.Attributes("LandLine") Is Nothing OrElse Trim(nodestorePTQty.Attributes("LandLine").Value) = "" Then
             Else
-                oA4Huid4eci.lblStoreAddress.Text += "Phone : " + nodestorePTQty.Attributes("LandLine").Value
+                oReport.lblStoreAddress.Text += "Phone : " + nodestorePTQty.Attributes("LandLine").Value
             End If
 
             ErrorCheck = "28"
@@ -408,7 +408,7 @@ Public Class AlvaVex
             Else
                 ' Fax follows the phone number on the same line, and only then is a new line
                 ' added.
-                oA4Huid4eci.lblStoreAddress.Text += "  Fax : " + nodestorePTQty.Attributes("Fax").Value + vbNewLine
+                oReport.lblStoreAddress.Text += "  Fax : " + nodestorePTQty.Attributes("Fax").Value + vbNewLine
             End If
 
             ErrorCheck = "29"
@@ -417,14 +417,14 @@ Public Class AlvaVex
 
             If nodestorePTQty.Attributes("TINNumber") Is Nothing OrElse Trim(nodestorePTQty.Attributes("TINNumber").Value) = "" Then
             Else
-                oA4Huid4eci.lblStTIN.Text = nodestorePTQty.Attributes("TINNumber").Value
+                oReport.lblStTIN.Text = nodestorePTQty.Attributes("TINNumber").Value
             End If
 
             ErrorCheck = "31"
 
             If nodestorePTQty.Attributes("CSTNumber") Is Nothing OrElse Trim(nodestorePTQty.Attributes("CSTNumber").Value) = "" Then
             Else
-                oA4Huid4eci.lblStCST.Text = nodestorePTQty.Attributes("CSTNumber").Value
+                oReport.lblStCST.Text = nodestorePTQty.Attributes("CSTNumber").Value
             End If
 
             ErrorCheck = "32"
@@ -470,42 +470,42 @@ Public Class AlvaVex
                 Else
                     cName = nodestorePTQty.Attributes("StoreName").Value
                 End If
-                oA4Huid4eci.lblBuystrore.Text = cName & vbNewLine
+                oReport.lblBuystrore.Text = cName & vbNewLine
 
                 If nodestorePTQty.Attributes("Address1") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Address1").Value) = "" Then
                 Else
-                    oA4Huid4eci.lbladd.Text = nodestorePTQty.Attributes("Address1").Value & vbNewLine
+                    oReport.lbladd.Text = nodestorePTQty.Attributes("Address1").Value & vbNewLine
                 End If
 
                 If nodestorePTQty.Attributes("Address2") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Address2").Value) = "" Then
                 Else
-                    oA4Huid4eci.lbladd.Text += nodestorePTQty.Attributes("Address2").Value & vbNewLine
+                    oReport.lbladd.Text += nodestorePTQty.Attributes("Address2").Value & vbNewLine
                 End If
 
                 If nodestorePTQty.Attributes("Address3") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Address3").Value) = "" Then
                 Else
-                    oA4Huid4eci.lbladd.Text += nodestorePTQty.Attributes("Address3").Value & vbNewLine
+                    oReport.lbladd.Text += nodestorePTQty.Attributes("Address3").Value & vbNewLine
                 End If
 
                 If nodestorePTQty.Attributes("Mobile") Is Nothing OrElse Trim(nodestorePTQty.Attributes("Mobile").Value) = "" Then
                 Else
-                    oA4Huid4eci.lblContact.Text = (nodestorePTQty.Attributes("Mobile").Value)
+                    oReport.lblContact.Text = (nodestorePTQty.Attributes("Mobile").Value)
                 End If
 
                 ' Pincode is required whenever the city is not empty, because it is read
                 ' without a check.
                 If CutStoreCity <> "" Then
-                    oA4Huid4eci.lbladd.Text += CutStoreCity + " - " + nodestorePTQty.Attributes("Pincode").Value
+                    oReport.lbladd.Text += CutStoreCity + " - " + nodestorePTQty.Attributes("Pincode").Value
                 End If
 
                 If nodestorePTQty.Attributes("TINNumber") Is Nothing OrElse Trim(nodestorePTQty.Attributes("TINNumber").Value) = "" Then
                 Else
-                    oA4Huid4eci.lblTIN.Text = nodestorePTQty.Attributes("TINNumber").Value & vbNewLine
+                    oReport.lblTIN.Text = nodestorePTQty.Attributes("TINNumber").Value & vbNewLine
                 End If
 
                 If nodestorePTQty.Attributes("CSTNumber") Is Nothing OrElse Trim(nodestorePTQty.Attributes("CSTNumber").Value) = "" Then
                 Else
-                    oA4Huid4eci.lblCST.Text = nodestorePTQty.Attributes("CSTNumber").Value
+                    oReport.lblCST.Text = nodestorePTQty.Attributes("CSTNumber").Value
                 End If
             End If
             ErrorCheck = "43"
@@ -514,7 +514,7 @@ Public Class AlvaVex
             Dim prectext As String = Helper.GetPrecision4Reports()
 
             ErrorCheck = "44"
-            oA4Huid4eci.lblISNo.Text = NewFNum
+            oReport.lblISNo.Text = NewFNum
             ErrorCheck = "45"
 
             Dim OrderRef As String = ""
@@ -544,44 +544,44 @@ Public Class AlvaVex
 
             ErrorCheck = "47"
             ' The bill date always prints as day/month/year, whatever the culture.
-            oA4Huid4eci.lblISDate.Text = Format(Print_TransactionDate, "dd/MM/yyyy")
+            oReport.lblISDate.Text = Format(Print_TransactionDate, "dd/MM/yyyy")
 
             ' This marks all rows, including the renumbered ones, as unchanged before binding.
             oDs.AcceptChanges()
             ErrorCheck = "58"
             ' "Product" is the table name ReadXml inferred from the Product elements, and the
             ' bindings below address columns through it.
-            oA4Huid4eci.DataSource = oDs
-            oA4Huid4eci.DataMember = "Product"
+            oReport.DataSource = oDs
+            oReport.DataMember = "Product"
 
             ErrorCheck = "59"
 
 
-            oA4Huid4eci.cellSno.DataBindings.Add("Text", oDs, "Product.SNo")
-            oA4Huid4eci.cellGoods.DataBindings.Add("Text", oDs, "Product.ProductFullName")
-            oA4Huid4eci.CellGms.DataBindings.Add("Text", oDs, "Product.Weight")
-            oA4Huid4eci.cellQuantity.DataBindings.Add("Text", oDs, "Product.Quantity")
+            oReport.cellSno.DataBindings.Add("Text", oDs, "Product.SNo")
+            oReport.cellGoods.DataBindings.Add("Text", oDs, "Product.ProductFullName")
+            oReport.CellGms.DataBindings.Add("Text", oDs, "Product.Weight")
+            oReport.cellQuantity.DataBindings.Add("Text", oDs, "Product.Quantity")
             ' The report precision format is applied only to Rate, Tax, TaxAmount and
             ' TransactionAmount. The other columns bind their text unformatted.
-            oA4Huid4eci.cellRate.DataBindings.Add("Text", oDs, "Product.Rate", prectext)
-            oA4Huid4eci.cellUnitAmt.DataBindings.Add("Text", oDs, "Product.BillAmount")
-            oA4Huid4eci.CellVatDesc.DataBindings.Add("Text", oDs, "Product.Tax", prectext)
-            oA4Huid4eci.cellTax.DataBindings.Add("Text", oDs, "Product.TaxAmount", prectext)
-            oA4Huid4eci.celltotal.DataBindings.Add("Text", oDs, "Product.TransactionAmount", prectext)
+            oReport.cellRate.DataBindings.Add("Text", oDs, "Product.Rate", prectext)
+            oReport.cellUnitAmt.DataBindings.Add("Text", oDs, "Product.BillAmount")
+            oReport.CellVatDesc.DataBindings.Add("Text", oDs, "Product.Tax", prectext)
+            oReport.cellTax.DataBindings.Add("Text", oDs, "Product.TaxAmount", prectext)
+            oReport.celltotal.DataBindings.Add("Text", oDs, "Product.TransactionAmount", prectext)
             ErrorCheck = "60"
 
             ErrorCheck = "61"
 
             ' This parses back the F2 text written to cellGtotal and cellGtax above, so those
             ' cells must be filled before this point.
-            Dim tiTRANSAMTTOTAL As Double = oA4Huid4eci.cellGtotal.Text
+            Dim tiTRANSAMTTOTAL As Double = oReport.cellGtotal.Text
             ErrorCheck = "62"
-            Dim tiTRANSTAXTOTAL As Double = oA4Huid4eci.cellGtax.Text
+            Dim tiTRANSTAXTOTAL As Double = oReport.cellGtax.Text
             ErrorCheck = "63"
             Dim tiNETTOTAL As Double = tiTRANSAMTTOTAL - tiTRANSTAXTOTAL
             If nodeHeader.Attributes("AdditionalInformation") Is Nothing OrElse Trim(nodeHeader.Attributes("AdditionalInformation").Value) = "" Then
             Else
-                oA4Huid4eci.CellRemarks.Text = nodeHeader.Attributes("AdditionalInformation").Value
+                oReport.CellRemarks.Text = nodeHeader.Attributes("AdditionalInformation").Value
             End If
             ErrorCheck = "71"
 
@@ -589,7 +589,7 @@ Public Class AlvaVex
 
             If nodeHeader.Attributes("ROD") Is Nothing OrElse Trim(nodeHeader.Attributes("ROD").Value) = "" Then
             Else
-                oA4Huid4eci.lblRoundOff.Text = nodeHeader.Attributes("ROD").Value
+                oReport.lblRoundOff.Text = nodeHeader.Attributes("ROD").Value
             End If
 
             ' Precision is read from whichever store nodestorePTQty holds at this point. The
@@ -602,14 +602,14 @@ Public Class AlvaVex
             ' over the shared Terms.rtf. If neither exists, the terms label is left as
             ' designed. The folder name is the setup information with spaces removed.
             If System.IO.File.Exists(HttpContext.Current.Request.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/" + Print_StoreCode.ToString + ".rtf")) Then
-                oA4Huid4eci.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/" + Print_StoreCode.ToString + ".rtf"))
+                oReport.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/" + Print_StoreCode.ToString + ".rtf"))
             ElseIf System.IO.File.Exists(HttpContext.Current.Request.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/Terms.rtf")) Then
-                oA4Huid4eci.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/Terms.rtf"))
+                oReport.lblTerms.LoadFile(HttpContext.Current.Server.MapPath("/shopaid/ispages/bills/" + oSetup.Information.Replace(" ", "") + "/Terms/Terms.rtf"))
             End If
 
             ErrorCheck = "75"
 
-            Return oA4Huid4eci
+            Return oReport
 
         Catch ex As Exception
             ' Callers receive only the step marker and the message text.
